@@ -147,8 +147,10 @@ Public Class Snippet
         Return tempsrtinhj
     End Function
     Public Sub savefile()
-        ' With no path yet, snSave_FileOk sets oldpath and calls this method again.
-        If oldpath = Nothing Then
+        ' With no path yet (none, or the placeholder), snSave_FileOk sets oldpath and calls this
+        ' method again.
+        If oldpath = Nothing Or oldpath = My.Computer.FileSystem.SpecialDirectories.MyDocuments + _
+        "Untitled.txt" Then
             snSave.ShowDialog()
         Else
             ' The file is the comment block followed by the code block. For example, with index 1,
@@ -287,9 +289,8 @@ Public Class Snippet
     End Sub
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As _
     System.EventArgs) Handles NewToolStripMenuItem.Click
-        ' changes is only recomputed by comparechanges, which this handler does not call, so it
-        ' holds the result of the last Open, Exit or close check. With changes pending, a second
-        ' editor window opens instead of clearing this one.
+        ' With changes pending, a second editor window opens instead of clearing this one.
+        comparechanges()
         If changes = False Then
             TextBox1.Clear()
             RichTextBox1.Clear()
@@ -356,7 +357,10 @@ Public Class Snippet
             mainmsgbox = MsgBox(prompt, MsgBoxStyle.YesNoCancel, "Snippet Editor")
             If mainmsgbox = MsgBoxResult.Yes Then
                 savefile()
+                Me.Close()
             ElseIf mainmsgbox = MsgBoxResult.No Then
+                ' The changes are dropped, so FormClosing does not ask a second time.
+                startchanges()
                 Me.Close()
             ElseIf mainmsgbox = MsgBoxResult.Cancel Then
             End If
@@ -533,6 +537,7 @@ Public Class Snippet
     End Sub
     
     Private Sub RecentFilesToolStripMenuItem_DropDownOpening(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecentFilesToolStripMenuItem.DropDownOpening
+        RecentFilesToolStripMenuItem_MouseEnter(sender, e)
     End Sub
 
     ''' <summary>
@@ -609,5 +614,9 @@ Public Class Snippet
     Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As _
                System.EventArgs) Handles SearchToolStripMenuItem.Click
         MsgBox("Visit the Website http://snippets.example for more Info.", MsgBoxStyle.Information)
+    End Sub
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As _
+               System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox("GO!Script 3.0", MsgBoxStyle.Information)
     End Sub
 End Class
