@@ -148,7 +148,7 @@ Public Class Snippet
     End Function
     Public Sub savefile()
         ' With no path yet (none, or the placeholder), snSave_FileOk sets oldpath and calls this
-        ' method again.
+        ' method again, which stores the path.
         If oldpath = Nothing Or oldpath = My.Computer.FileSystem.SpecialDirectories.MyDocuments + _
         "Untitled.txt" Then
             snSave.ShowDialog()
@@ -158,8 +158,8 @@ Public Class Snippet
             ' lines this leaves when the file is reloaded.
             slop3 = t1()
             IO.File.WriteAllText(temp + "\stmp3.stm", Environment.NewLine + slop3)
-            ' With no comment type chosen (SelectedIndex -1), none of these branches writes to
-            ' oldpath, but the copy and the snapshot below still run.
+            ' With no comment type chosen (SelectedIndex -1) there is no marker to write, so
+            ' nothing is saved and the changes stay pending.
             If ComboBox1.SelectedIndex = 0 Then
                 slop2 = rem1()
                 IO.File.WriteAllText(temp + "\stmp2.stm", slop2)
@@ -178,6 +178,9 @@ Public Class Snippet
                 slop4 = IO.File.ReadAllText(temp + "\stmp0.stm") + IO.File.ReadAllText(temp + _
                 "\stmp3.stm")
                 IO.File.WriteAllText(oldpath, slop4)
+            Else
+                MsgBox("Choose Comments Type", MsgBoxStyle.Exclamation, "Snippet Editor")
+                Exit Sub
             End If
             Dim itmfa As New IO.FileInfo(oldpath)
             Dim olerr As IO.IOException
@@ -188,8 +191,8 @@ Public Class Snippet
             Catch olerr
             End Try
             startchanges()
+            storpath()
         End If
-        storpath()
     End Sub
     ''' <summary>
     ''' All three fields are cleared before reading, so a missing file leaves them empty and throws
@@ -202,26 +205,32 @@ Public Class Snippet
         Dim stline() As String = IO.File.ReadAllLines(str3)
         For Each line In stline
             ' Code lines are saved with a "!" prefix, so they never match the comment markers
-            ' tested here. Only the marker is removed and the space written after it stays, so "//
-            ' hi" loads as " hi".
+            ' tested here. The marker is removed with the space written after it, so "// hi" loads
+            ' as "hi".
             If line.StartsWith("//") Then
-                ' Each line is appended after a newline, so the box starts with an empty line.
-                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + line.Remove(0, 2)
+                ' Each line is appended after a newline, and the empty line this leaves at the top of
+                ' the box is dropped after the loop.
+                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + _
+                line.Remove(0, If(line.StartsWith("// "), 3, 2))
                 ' The comment type comes from the last comment line read.
                 Me.ComboBox1.SelectedIndex = 1
             ElseIf line.StartsWith("REM") Then
-                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + line.Remove(0, 3)
+                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + _
+                line.Remove(0, If(line.StartsWith("REM "), 4, 3))
                 Me.ComboBox1.SelectedIndex = 0
             ElseIf line.StartsWith("!") Then
                 RichTextBox2.Text = RichTextBox2.Text + Environment.NewLine + line.Remove(0, 1)
             ElseIf line.StartsWith(";") Then
-                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + line.Remove(0, 1)
+                RichTextBox1.Text = RichTextBox1.Text + Environment.NewLine + _
+                line.Remove(0, If(line.StartsWith("; "), 2, 1))
                 Me.ComboBox1.SelectedIndex = 2
             ElseIf line = "" Then
             Else
                 RichTextBox2.Text = RichTextBox2.Text + Environment.NewLine + line
             End If
         Next
+        RichTextBox1.Lines = RichTextBox1.Lines.Skip(1).ToArray()
+        RichTextBox2.Lines = RichTextBox2.Lines.Skip(1).ToArray()
         Dim checkerrwtf As New IO.FileInfo(str3)
         Dim nameindex As Integer = checkerrwtf.Name.Length
         Dim extindex As Integer = checkerrwtf.Extension.Length
@@ -266,6 +275,9 @@ Public Class Snippet
             mainmsgbox = MsgBox(prompt, MsgBoxStyle.YesNoCancel, "Snippet Editor")
             If mainmsgbox = MsgBoxResult.Yes Then
                 savefile()
+                ' A save that did not happen (no name given, no comment type) keeps the window open.
+                comparechanges()
+                e.Cancel = changes
             ElseIf mainmsgbox = MsgBoxResult.No Then
             ElseIf mainmsgbox = MsgBoxResult.Cancel Then
                 e.Cancel = True
@@ -312,7 +324,8 @@ Public Class Snippet
             mainmsgbox = MsgBox(prompt, MsgBoxStyle.YesNoCancel, "Snippet Editor")
             If mainmsgbox = MsgBoxResult.Yes Then
                 savefile()
-                snOpen.ShowDialog()
+                comparechanges()
+                If changes = False Then snOpen.ShowDialog()
             ElseIf mainmsgbox = MsgBoxResult.No Then
                 snOpen.ShowDialog()
             ElseIf mainmsgbox = MsgBoxResult.Cancel Then
@@ -541,10 +554,34 @@ Public Class Snippet
     End Sub
 
     ''' <summary>
-    ''' Same steps as snOpen_FileOk. det runs first, so a failed read leaves oldpath and the recent
-    ''' list unchanged.
+    ''' A recent file that is gone is reported, and pending changes are asked about as Open does.
+    ''' Returns False when the file is not to be opened: it is gone, Cancel was chosen, or the save
+    ''' that Yes asked for did not happen.
+    ''' </summary>
+    Public Function askopen(ByVal str3 As String) As Boolean
+        If IO.File.Exists(str3) = False Then
+            MsgBox(str3 + " could not be found.", MsgBoxStyle.Exclamation, "Snippet Editor")
+            Return False
+        End If
+        Dim mainmsgbox As MsgBoxResult
+        comparechanges()
+        If changes = True Then
+            mainmsgbox = MsgBox(prompt, MsgBoxStyle.YesNoCancel, "Snippet Editor")
+            If mainmsgbox = MsgBoxResult.Yes Then
+                savefile()
+                comparechanges()
+                Return changes = False
+            ElseIf mainmsgbox = MsgBoxResult.Cancel Then
+                Return False
+            End If
+        End If
+        Return True
+    End Function
+    ''' <summary>
+    ''' Same steps as snOpen_FileOk, once askopen allows it.
     ''' </summary>
     Private Sub fil1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil1.Click
+        If askopen(fil1.Text) = False Then Exit Sub
         emptycache()
         det(fil1.Text)
         oldfile = True
@@ -554,6 +591,7 @@ Public Class Snippet
     End Sub
 
     Private Sub fil2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil2.Click
+        If askopen(fil2.Text) = False Then Exit Sub
         emptycache()
         det(fil2.Text)
         oldfile = True
@@ -563,6 +601,7 @@ Public Class Snippet
     End Sub
 
     Private Sub fil3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil3.Click
+        If askopen(fil3.Text) = False Then Exit Sub
         emptycache()
         det(fil3.Text)
         oldfile = True
@@ -572,6 +611,7 @@ Public Class Snippet
     End Sub
 
     Private Sub fil4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil4.Click
+        If askopen(fil4.Text) = False Then Exit Sub
         emptycache()
         det(fil4.Text)
         oldfile = True

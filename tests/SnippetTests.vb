@@ -89,10 +89,17 @@ Public Class SnippetTests
         Dim editor = Driver.Editor()
         Answer(AddressOf editor.OpenToolStripMenuItem.PerformClick, file)
         Assert.Equal("opened", editor.TextBox1.Text)
-        Assert.Equal(NL & " a" & NL & " b" & NL & " c", editor.RichTextBox1.Text)
-        Assert.Equal(NL & "x=1" & NL & "plain", editor.RichTextBox2.Text)
+        Assert.Equal("a" & NL & "b" & NL & "c", editor.RichTextBox1.Text)
+        Assert.Equal("x=1" & NL & "plain", editor.RichTextBox2.Text)
         Assert.Equal(1, editor.ComboBox1.SelectedIndex)
         Assert.Equal(file, Global.goscript.My.Settings.SFile1)
+        ' Saved straight back, then opened and saved again: the file keeps its lines.
+        Dim lines = {"", "// a", "// b", "// c", "", "!x=1", "!plain"}
+        editor.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal(lines, IO.File.ReadAllLines(file))
+        Answer(AddressOf editor.OpenToolStripMenuItem.PerformClick, file)
+        editor.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal(lines, IO.File.ReadAllLines(file))
     End Sub
 
     <Fact>
@@ -110,7 +117,7 @@ Public Class SnippetTests
             saved, source)
         Assert.Equal(3, seen.Count)
         Assert.EndsWith("!typed", IO.File.ReadAllText(saved))
-        Assert.Equal(NL & "from file", editor.RichTextBox2.Text)
+        Assert.Equal("from file", editor.RichTextBox2.Text)
     End Sub
 
     <Fact>
@@ -128,6 +135,32 @@ Public Class SnippetTests
         editor.fil2.PerformClick()
         Assert.Equal("older", editor.TextBox1.Text)
         Assert.Equal(older, Global.goscript.My.Settings.SFile1)
+        ' Unsaved changes are asked about first, and Cancel keeps them.
+        editor.RichTextBox2.Text = "changed"
+        Assert.Equal({Snippet.prompt}, Answer(AddressOf editor.fil2.PerformClick, DialogResult.Cancel))
+        Assert.Equal("changed", editor.RichTextBox2.Text)
+        ' A file that is gone is reported and the boxes stay as they are.
+        IO.File.Delete(newer)
+        Assert.Equal({newer & " could not be found."}, Answer(AddressOf editor.fil1.PerformClick))
+        Assert.Equal("changed", editor.RichTextBox2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithNoCommentTypeWritesNothingAndKeepsTheChangesPending()
+        Dim file = Driver.Target("untyped.godos")
+        Dim editor = Driver.Editor()
+        editor.ComboBox1.SelectedIndex = -1
+        editor.RichTextBox2.Text = "code"
+        Assert.Equal({"", "Choose Comments Type"}, _
+            Answer(AddressOf editor.SaveToolStripMenuItem.PerformClick, file))
+        Assert.False(IO.File.Exists(file))
+        Assert.NotEqual(file, Global.goscript.My.Settings.SFile1)
+        ' Closing asks again, and a Yes whose save does not happen keeps the window open.
+        Assert.Equal({Snippet.prompt, "Choose Comments Type"}, _
+            Answer(AddressOf editor.Close, DialogResult.Yes))
+        Assert.False(editor.IsDisposed)
+        ' Closing stores the comment type, and the next editor should start with the first one.
+        editor.ComboBox1.SelectedIndex = 0
     End Sub
 
     <Fact>
