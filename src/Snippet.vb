@@ -51,8 +51,8 @@ Public Class Snippet
         My.Settings.Save()
         ' This reads as (oldpath = "") = False, meaning a path is set.
         If oldpath = "" = False Then
-            Dim itmfa As New IO.FileInfo(oldpath)
-            Me.Text = itmfa.Name + "- GO!Script 3.0"
+            Dim snippetfile As New IO.FileInfo(oldpath)
+            Me.Text = snippetfile.Name + "- GO!Script 3.0"
         Else
             Me.Text = "GO!Script 3.0"
         End If
@@ -70,7 +70,7 @@ Public Class Snippet
         My.Settings.comstate = Me.ComboBox1.SelectedIndex
         My.Settings.Save()
     End Sub
-    Public slop0, slop1, slop2, slop3, slop4, tempsrtinhj As String
+    Public slop0, slop1, slop2, slop3, slop4, tempstring As String
     Function colon()
         Try
             ' Deleting first keeps the appends below from adding to the previous save's text. Only
@@ -86,11 +86,11 @@ Public Class Snippet
             "; " + line, True)
         Next
         Try
-            tempsrtinhj = IO.File.ReadAllText(temp + "\tmpc.gotmp")
+            tempstring = IO.File.ReadAllText(temp + "\tmpc.gotmp")
         Catch tfer As Exception
-            tempsrtinhj = Nothing
+            tempstring = Nothing
         End Try
-        Return tempsrtinhj
+        Return tempstring
     End Function
     Function rem1()
         Try
@@ -103,11 +103,11 @@ Public Class Snippet
             "REM " + line, True)
         Next
         Try
-            tempsrtinhj = IO.File.ReadAllText(temp + "\tmp3.gotmp")
+            tempstring = IO.File.ReadAllText(temp + "\tmp3.gotmp")
         Catch tfer As Exception
-            tempsrtinhj = Nothing
+            tempstring = Nothing
         End Try
-        Return tempsrtinhj
+        Return tempstring
     End Function
     Function slash()
         Try
@@ -120,11 +120,11 @@ Public Class Snippet
             "// " + line, True)
         Next
         Try
-            tempsrtinhj = IO.File.ReadAllText(temp + "\tmp2.gotmp")
+            tempstring = IO.File.ReadAllText(temp + "\tmp2.gotmp")
         Catch tfer As Exception
-            tempsrtinhj = Nothing
+            tempstring = Nothing
         End Try
-        Return tempsrtinhj
+        Return tempstring
     End Function
     ''' <summary>
     ''' The code section uses "!" with no space, so Remove(0, 1) in det gives each line back
@@ -140,11 +140,11 @@ Public Class Snippet
             "!" + line, True)
         Next
         Try
-            tempsrtinhj = IO.File.ReadAllText(temp + "\tmp4.gotmp")
+            tempstring = IO.File.ReadAllText(temp + "\tmp4.gotmp")
         Catch tfer As Exception
-            tempsrtinhj = Nothing
+            tempstring = Nothing
         End Try
-        Return tempsrtinhj
+        Return tempstring
     End Function
     Public Sub savefile()
         ' With no path yet (none, or the placeholder), snSave_FileOk sets oldpath and calls this
@@ -182,12 +182,12 @@ Public Class Snippet
                 MsgBox("Choose Comments Type", MsgBoxStyle.Exclamation, "Snippet Editor")
                 Exit Sub
             End If
-            Dim itmfa As New IO.FileInfo(oldpath)
+            Dim snippetfile As New IO.FileInfo(oldpath)
             Dim olerr As IO.IOException
             Try
                 ' CopyTo does not overwrite, so it throws IOException once a file of that name is
                 ' in the snippets folder. The copy there is made only on the first save of a name.
-                itmfa.CopyTo(Application.StartupPath + "\snippets\" + itmfa.Name)
+                snippetfile.CopyTo(Application.StartupPath + "\snippets\" + snippetfile.Name)
             Catch olerr
             End Try
             startchanges()
@@ -231,13 +231,13 @@ Public Class Snippet
         Next
         RichTextBox1.Lines = RichTextBox1.Lines.Skip(1).ToArray()
         RichTextBox2.Lines = RichTextBox2.Lines.Skip(1).ToArray()
-        Dim checkerrwtf As New IO.FileInfo(str3)
-        Dim nameindex As Integer = checkerrwtf.Name.Length
-        Dim extindex As Integer = checkerrwtf.Extension.Length
+        Dim snippetfile As New IO.FileInfo(str3)
+        Dim nameindex As Integer = snippetfile.Name.Length
+        Dim extindex As Integer = snippetfile.Extension.Length
         ' The title is the file name without its extension. "a.godos" has Name length 7 and
         ' Extension length 6, so Remove(1, 6) leaves "a". With no extension nothing is removed.
-        Dim itms As String = checkerrwtf.Name.Remove(nameindex - extindex, extindex)
-        Me.TextBox1.Text = itms
+        Dim title As String = snippetfile.Name.Remove(nameindex - extindex, extindex)
+        Me.TextBox1.Text = title
     End Sub
     Public changes As Boolean = False
     Public Sub comparechanges()
