@@ -70,7 +70,7 @@ Public Class Snippet
         My.Settings.comstate = Me.ComboBox1.SelectedIndex
         My.Settings.Save()
     End Sub
-    Public slop0, slop1, slop2, slop3, slop4, tempstring As String
+    Public colontext, slashtext, remtext, codetext, filetext, tempstring As String
     Function colon()
         Try
             ' Deleting first keeps the appends below from adding to the previous save's text. Only
@@ -127,10 +127,10 @@ Public Class Snippet
         Return tempstring
     End Function
     ''' <summary>
-    ''' The code section uses "!" with no space, so Remove(0, 1) in det gives each line back
+    ''' The code section uses "!" with no space, so Remove(0, 1) in openfile gives each line back
     ''' unchanged.
     ''' </summary>
-    Function t1()
+    Function code()
         Try
             My.Computer.FileSystem.DeleteFile(temp + "\tmp4.gotmp")
         Catch err As IO.FileNotFoundException
@@ -154,30 +154,30 @@ Public Class Snippet
             snSave.ShowDialog()
         Else
             ' The file is the comment block followed by the code block. For example, with index 1,
-            ' comment "hi" and code "x=1", it is "\r\n// hi" + "\r\n\r\n!x=1". det skips the blank
-            ' lines this leaves when the file is reloaded.
-            slop3 = t1()
-            IO.File.WriteAllText(temp + "\stmp3.stm", Environment.NewLine + slop3)
+            ' comment "hi" and code "x=1", it is "\r\n// hi" + "\r\n\r\n!x=1". openfile skips the
+            ' blank lines this leaves when the file is reloaded.
+            codetext = code()
+            IO.File.WriteAllText(temp + "\stmp3.stm", Environment.NewLine + codetext)
             ' With no comment type chosen (SelectedIndex -1) there is no marker to write, so
             ' nothing is saved and the changes stay pending.
             If ComboBox1.SelectedIndex = 0 Then
-                slop2 = rem1()
-                IO.File.WriteAllText(temp + "\stmp2.stm", slop2)
-                slop4 = IO.File.ReadAllText(temp + "\stmp2.stm") + IO.File.ReadAllText(temp + _
+                remtext = rem1()
+                IO.File.WriteAllText(temp + "\stmp2.stm", remtext)
+                filetext = IO.File.ReadAllText(temp + "\stmp2.stm") + IO.File.ReadAllText(temp + _
                 "\stmp3.stm")
-                IO.File.WriteAllText(oldpath, slop4)
+                IO.File.WriteAllText(oldpath, filetext)
             ElseIf ComboBox1.SelectedIndex = 1 Then
-                slop1 = slash()
-                IO.File.WriteAllText(temp + "\stmp1.stm", slop1)
-                slop4 = IO.File.ReadAllText(temp + "\stmp1.stm") + IO.File.ReadAllText(temp + _
+                slashtext = slash()
+                IO.File.WriteAllText(temp + "\stmp1.stm", slashtext)
+                filetext = IO.File.ReadAllText(temp + "\stmp1.stm") + IO.File.ReadAllText(temp + _
                 "\stmp3.stm")
-                IO.File.WriteAllText(oldpath, slop4)
+                IO.File.WriteAllText(oldpath, filetext)
             ElseIf ComboBox1.SelectedIndex = 2 Then
-                slop0 = colon()
-                IO.File.WriteAllText(temp + "\stmp0.stm", slop0)
-                slop4 = IO.File.ReadAllText(temp + "\stmp0.stm") + IO.File.ReadAllText(temp + _
+                colontext = colon()
+                IO.File.WriteAllText(temp + "\stmp0.stm", colontext)
+                filetext = IO.File.ReadAllText(temp + "\stmp0.stm") + IO.File.ReadAllText(temp + _
                 "\stmp3.stm")
-                IO.File.WriteAllText(oldpath, slop4)
+                IO.File.WriteAllText(oldpath, filetext)
             Else
                 MsgBox("Choose Comments Type", MsgBoxStyle.Exclamation, "Snippet Editor")
                 Exit Sub
@@ -198,11 +198,11 @@ Public Class Snippet
     ''' All three fields are cleared before reading, so a missing file leaves them empty and throws
     ''' before any caller changes oldpath.
     ''' </summary>
-    Public Sub det(ByRef str3 As String)
+    Public Sub openfile(ByRef filepath As String)
         TextBox1.Clear()
         RichTextBox1.Clear()
         RichTextBox2.Clear()
-        Dim stline() As String = IO.File.ReadAllLines(str3)
+        Dim stline() As String = IO.File.ReadAllLines(filepath)
         For Each line In stline
             ' Code lines are saved with a "!" prefix, so they never match the comment markers
             ' tested here. The marker is removed with the space written after it, so "// hi" loads
@@ -231,12 +231,12 @@ Public Class Snippet
         Next
         RichTextBox1.Lines = RichTextBox1.Lines.Skip(1).ToArray()
         RichTextBox2.Lines = RichTextBox2.Lines.Skip(1).ToArray()
-        Dim snippetfile As New IO.FileInfo(str3)
-        Dim nameindex As Integer = snippetfile.Name.Length
-        Dim extindex As Integer = snippetfile.Extension.Length
+        Dim snippetfile As New IO.FileInfo(filepath)
+        Dim namelength As Integer = snippetfile.Name.Length
+        Dim extlength As Integer = snippetfile.Extension.Length
         ' The title is the file name without its extension. "a.godos" has Name length 7 and
         ' Extension length 6, so Remove(1, 6) leaves "a". With no extension nothing is removed.
-        Dim title As String = snippetfile.Name.Remove(nameindex - extindex, extindex)
+        Dim title As String = snippetfile.Name.Remove(namelength - extlength, extlength)
         Me.TextBox1.Text = title
     End Sub
     Public changes As Boolean = False
@@ -337,7 +337,7 @@ Public Class Snippet
     Private Sub snOpen_FileOk(ByVal sender As System.Object, ByVal e As _
     System.ComponentModel.CancelEventArgs) Handles snOpen.FileOk
         emptycache()
-        det(snOpen.FileName)
+        openfile(snOpen.FileName)
         oldfile = True
         oldpath = snOpen.FileName
         startchanges()
@@ -558,9 +558,9 @@ Public Class Snippet
     ''' Returns False when the file is not to be opened: it is gone, Cancel was chosen, or the save
     ''' that Yes asked for did not happen.
     ''' </summary>
-    Public Function askopen(ByVal str3 As String) As Boolean
-        If IO.File.Exists(str3) = False Then
-            MsgBox(str3 + " could not be found.", MsgBoxStyle.Exclamation, "Snippet Editor")
+    Public Function askopen(ByVal filepath As String) As Boolean
+        If IO.File.Exists(filepath) = False Then
+            MsgBox(filepath + " could not be found.", MsgBoxStyle.Exclamation, "Snippet Editor")
             Return False
         End If
         Dim mainmsgbox As MsgBoxResult
@@ -583,7 +583,7 @@ Public Class Snippet
     Private Sub fil1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil1.Click
         If askopen(fil1.Text) = False Then Exit Sub
         emptycache()
-        det(fil1.Text)
+        openfile(fil1.Text)
         oldfile = True
         oldpath = fil1.Text
         startchanges()
@@ -593,7 +593,7 @@ Public Class Snippet
     Private Sub fil2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil2.Click
         If askopen(fil2.Text) = False Then Exit Sub
         emptycache()
-        det(fil2.Text)
+        openfile(fil2.Text)
         oldfile = True
         oldpath = fil2.Text
         startchanges()
@@ -603,7 +603,7 @@ Public Class Snippet
     Private Sub fil3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil3.Click
         If askopen(fil3.Text) = False Then Exit Sub
         emptycache()
-        det(fil3.Text)
+        openfile(fil3.Text)
         oldfile = True
         oldpath = fil3.Text
         startchanges()
@@ -613,7 +613,7 @@ Public Class Snippet
     Private Sub fil4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fil4.Click
         If askopen(fil4.Text) = False Then Exit Sub
         emptycache()
-        det(fil4.Text)
+        openfile(fil4.Text)
         oldfile = True
         oldpath = fil4.Text
         startchanges()
