@@ -183,12 +183,11 @@ Public Class Snippet
                 Exit Sub
             End If
             Dim snippetfile As New IO.FileInfo(oldpath)
-            Dim olerr As IO.IOException
             Try
                 ' CopyTo does not overwrite, so it throws IOException once a file of that name is
                 ' in the snippets folder. The copy there is made only on the first save of a name.
                 snippetfile.CopyTo(Application.StartupPath + "\snippets\" + snippetfile.Name)
-            Catch olerr
+            Catch olerr As IO.IOException
             End Try
             startchanges()
             storpath()
